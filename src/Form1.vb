@@ -68,11 +68,11 @@ Public Class Form1
         mwstanteil.BackColor = System.Drawing.Color.White
     End Sub
 
-    Private Sub x_Enter(sender As Object, e As System.EventArgs)
+    Private Sub x_Enter(sender As Object, e As System.EventArgs) Handles x.Enter
         x.BackColor = System.Drawing.Color.LemonChiffon
     End Sub
 
-    Private Sub x_Leave(sender As Object, e As System.EventArgs)
+    Private Sub x_Leave(sender As Object, e As System.EventArgs) Handles x.Leave
         x.BackColor = System.Drawing.Color.White
     End Sub
 

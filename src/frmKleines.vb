@@ -75,11 +75,11 @@ Public Class frmKleines
         mwstanteil.BackColor = Color.White
     End Sub
 
-    Private Sub x_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub x_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles x.Enter
         x.BackColor = Color.LemonChiffon
     End Sub
 
-    Private Sub x_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub x_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles x.Leave
         x.BackColor = Color.White
     End Sub
 
