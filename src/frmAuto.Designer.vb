@@ -29,7 +29,7 @@ Partial Class frmAuto
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(250, 17)
         Me.CheckBox1.TabIndex = 0
-        Me.CheckBox1.Text = "Programm beim Windows-Start automatisch starten"
+        Me.CheckBox1.Text = "Beim Windows-Start automatisch starten"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
