@@ -72,7 +72,7 @@ Public Class Form1Tests
         Assert.True(f.TopMost)
         Assert.True(Programm.Settings.VorderCheck)
 
-        f = Form1Geladen()
+        f = Form1Geladen(neustart:=True)
         Assert.True(f.CheckBox1.Checked)
         Assert.True(f.TopMost)
     End Sub
@@ -87,7 +87,7 @@ Public Class Form1Tests
         Assert.Equal(50, Programm.Settings.StartpositionTop)
         Assert.Equal(60, Programm.Settings.StartpositionLeft)
 
-        f = Form1Geladen()
+        f = Form1Geladen(neustart:=True)
         Assert.Equal("7", f.x.Text)
     End Sub
 

@@ -4,11 +4,12 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Base of every test: keeps the settings as they were before the test and puts them back
-''' afterwards, and points the update check at a file that does not exist.
+''' afterwards.
 ''' </summary>
 Public MustInherit Class FensterTest
     Implements IDisposable
 
+    Protected Shared ReadOnly FehlendeDatei As String = New Uri(IO.Path.Combine(IO.Path.GetTempPath(), "fehlt", "version.txt")).AbsoluteUri
     Private ReadOnly vorher As New Dictionary(Of String, Object)
 
     Protected Sub New()
@@ -17,18 +18,23 @@ Public MustInherit Class FensterTest
             vorher(p.Name) = Programm.MySettings.Default(p.Name)
         Next
         Programm.MyProject.Forms.frmKleines = Nothing
-        Programm.MySettings.Default("UpdateUrl") = New Uri(IO.Path.Combine(IO.Path.GetTempPath(), "fehlt", "version.txt")).AbsoluteUri
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each eintrag In vorher
-            Programm.MySettings.Default(eintrag.Key) = eintrag.Value
+            If Not Equals(Programm.MySettings.Default(eintrag.Key), eintrag.Value) Then Programm.MySettings.Default(eintrag.Key) = eintrag.Value
         Next
         Programm.MySettings.Default.Save()
     End Sub
 
-    ''' <summary>Starts Form1 anew, as the program does, and returns it once Form1_Load has run.</summary>
-    Protected Function Form1Geladen() As Form1
+    ''' <summary>
+    ''' Starts Form1 anew, as the program does, and returns it once Form1_Load has run. With neustart
+    ''' the settings are first read back from disk, as at the next start. The update check finds no
+    ''' version file.
+    ''' </summary>
+    Protected Function Form1Geladen(Optional neustart As Boolean = False) As Form1
+        If neustart Then Programm.Settings.Reload()
+        Programm.MySettings.Default("UpdateUrl") = FehlendeDatei
         Programm.MyProject.Forms.Form1 = Nothing
         Dim f As Form1 = Programm.MyProject.Forms.Form1
         f.Show()

@@ -15,12 +15,9 @@ Public Class TeilTests
         o.TextBox1.Text = "16"
         o.Button1.PerformClick()
         o.Button3.PerformClick()
-        Dim f = Programm.MyProject.Forms.Form1
-        Assert.Equal({"19", "7", "16"}, f.x.Items.Cast(Of String)())
+        Assert.Equal({"19", "7", "16"}, Programm.MyProject.Forms.Form1.x.Items.Cast(Of String)())
 
-        f.x.Items.Clear()
-        Satz_einlesen()
-        Assert.Equal({"19", "7", "16"}, f.x.Items.Cast(Of String)())
+        Assert.Equal({"19", "7", "16"}, Form1Geladen(neustart:=True).x.Items.Cast(Of String)())
     End Sub
 
     <Fact>
@@ -35,15 +32,16 @@ Public Class TeilTests
     Public Sub Keine_neuere_Version_startet_ohne_Frage()
         Dim datei = IO.Path.GetTempFileName()
         IO.File.WriteAllText(datei, "0.0.0.1")
-        Programm.MySettings.Default("UpdateUrl") = New Uri(datei).AbsoluteUri
-        Programm.Settings.AutoUpdate = True
         Dim f = Form1Geladen()
+        Programm.MySettings.Default("UpdateUrl") = New Uri(datei).AbsoluteUri
+        Updatepruefung()
         Assert.True(f.Visible)
         IO.File.Delete(datei)
     End Sub
 
     <Fact>
     Public Sub Unlesbare_UpdateUrl_wirft_nichts()
+        Programm.MySettings.Default("UpdateUrl") = FehlendeDatei
         Updatepruefung()
     End Sub
 
