@@ -15,9 +15,7 @@ Module Module1
     Private Sub Saetze_in_Box(ByVal box As ComboBox)
         Dim angezeigt As String = box.Text
         box.Items.Clear()
-        For Each satz As String In My.Settings.MwStSaetze.Split("|"c)
-            If satz <> "" Then box.Items.Add(satz)
-        Next
+        box.Items.AddRange(My.Settings.MwStSaetze.Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries))
         box.Text = angezeigt
     End Sub
 

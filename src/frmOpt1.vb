@@ -2,9 +2,7 @@ Public Class frmOpt1
 
     Private Sub frmOpt1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ListBox1.Items.Clear()
-        For Each satz As String In strAllItems.Split("|"c)
-            If satz <> "" Then ListBox1.Items.Add(satz)
-        Next
+        ListBox1.Items.AddRange(strAllItems.Split(New Char() {"|"c}, StringSplitOptions.RemoveEmptyEntries))
         TextBox1.Clear()
     End Sub
 
