@@ -190,6 +190,8 @@ Public Class frmKleines
         Me.Hide()
 
         Form1.Show()
+        ' Mono leaves Form1 disabled when a ShowDialog ends through Hide.
+        Form1.Enabled = True
 
     End Sub
 

@@ -101,15 +101,37 @@ Public Class TeilTests
     <Fact>
     Public Sub Kleine_Ansicht_gibt_Werte_und_Satz_an_Form1_zurueck()
         Dim f = Form1Geladen()
-        f.Hide()
-        Dim k As frmKleines = Programm.MyProject.Forms.frmKleines
-        k.Show()
-        k.x.Text = "7"
-        k.netto.Text = "100" : k.mwstanteil.Text = "7.00" : k.brutto.Text = "107.00"
-        k.Button5.PerformClick()
-        Assert.False(k.Visible)
-        Assert.True(f.Visible)
+        Dim zurueck As New Timer With {.Interval = 200}
+        AddHandler zurueck.Tick,
+            Sub()
+                zurueck.Stop()
+                Dim k As frmKleines = Programm.MyProject.Forms.frmKleines
+                k.x.Text = "7"
+                k.netto.Text = "100" : k.mwstanteil.Text = "7.00" : k.brutto.Text = "107.00"
+                k.Button5.PerformClick()
+            End Sub
+        zurueck.Start()
+        Rufe(f, "ToolStripButton2_Click", f.ToolStripButton2, EventArgs.Empty)
+        Assert.False(Programm.MyProject.Forms.frmKleines.Visible)
+        Assert.True(f.Visible And f.Enabled)
         Assert.Equal({"7", "100", "7.00", "107.00"}, {f.x.Text, f.netto.Text, f.mwstanteil.Text, f.brutto.Text})
+    End Sub
+
+    <Fact>
+    Public Sub Copyright_zeigt_Name_Version_Copyright_und_Firma()
+        Dim f = Form1Geladen()
+        Dim texte As String() = Nothing
+        Dim lesen As New Timer With {.Interval = 200}
+        AddHandler lesen.Tick,
+            Sub()
+                lesen.Stop()
+                Dim box = Application.OpenForms.OfType(Of Copyright1)().Single()
+                texte = {box.LabelProductName.Text, box.LabelVersion.Text, box.LabelCopyright.Text, box.LabelCompanyName.Text}
+                box.Close()
+            End Sub
+        lesen.Start()
+        f.ToolStripButton4.PerformClick()
+        Assert.Equal({"MwSt. 2013", "Version 1.0.0.0", "Copyright © 2013 Pelbemex NRW", "Pelbemex NRW"}, texte)
     End Sub
 
 End Class
