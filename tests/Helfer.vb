@@ -45,6 +45,20 @@ Public MustInherit Class FensterTest
         ziel.GetType().GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ziel, argumente)
     End Sub
 
+    ''' <summary>
+    ''' Runs one step once, from a timer of its own, so that it runs inside a ShowDialog that the
+    ''' test starts next.
+    ''' </summary>
+    Protected Shared Sub ImDialog(schritt As Action)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick,
+            Sub()
+                t.Stop()
+                schritt()
+            End Sub
+        t.Start()
+    End Sub
+
     ''' <summary>Hands one key to a KeyPress handler, as the control raises it.</summary>
     Protected Shared Function Taste(ziel As Object, methode As String, zeichen As Char) As KeyPressEventArgs
         Dim e As New KeyPressEventArgs(zeichen)

@@ -101,16 +101,13 @@ Public Class TeilTests
     <Fact>
     Public Sub Kleine_Ansicht_gibt_Werte_und_Satz_an_Form1_zurueck()
         Dim f = Form1Geladen()
-        Dim zurueck As New Timer With {.Interval = 200}
-        AddHandler zurueck.Tick,
+        ImDialog(
             Sub()
-                zurueck.Stop()
                 Dim k As frmKleines = Programm.MyProject.Forms.frmKleines
                 k.x.Text = "7"
                 k.netto.Text = "100" : k.mwstanteil.Text = "7.00" : k.brutto.Text = "107.00"
                 k.Button5.PerformClick()
-            End Sub
-        zurueck.Start()
+            End Sub)
         Rufe(f, "ToolStripButton2_Click", f.ToolStripButton2, EventArgs.Empty)
         Assert.False(Programm.MyProject.Forms.frmKleines.Visible)
         Assert.True(f.Visible And f.Enabled)
@@ -121,15 +118,12 @@ Public Class TeilTests
     Public Sub Copyright_zeigt_Name_Version_Copyright_und_Firma()
         Dim f = Form1Geladen()
         Dim texte As String() = Nothing
-        Dim lesen As New Timer With {.Interval = 200}
-        AddHandler lesen.Tick,
+        ImDialog(
             Sub()
-                lesen.Stop()
                 Dim box = Application.OpenForms.OfType(Of Copyright1)().Single()
                 texte = {box.LabelProductName.Text, box.LabelVersion.Text, box.LabelCopyright.Text, box.LabelCompanyName.Text}
                 box.Close()
-            End Sub
-        lesen.Start()
+            End Sub)
         f.ToolStripButton4.PerformClick()
         Assert.Equal({"MwSt. 2013", "Version 1.0.0.0", "Copyright © 2013 Pelbemex NRW", "Pelbemex NRW"}, texte)
     End Sub
