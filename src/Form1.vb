@@ -93,14 +93,14 @@ Public Class Form1
                 Case 22
                     brutto.Select()
                     brutto.Clear()
-                    brutto.SelectionStart = My.Computer.Clipboard.GetText
+                    brutto.SelectionStart = Len(My.Computer.Clipboard.GetText)
 
                 Case 13 '= Enter gedrückt
                     ' Marking Enter as handled keeps the key from reaching the text box itself.
                     e.Handled = True
 
-                    ' CDbl throws an InvalidCastException when the rate or amount text is empty or
-                    ' not a number.
+                    ' An empty or non-numeric rate or amount leaves the fields as they are.
+                    If Not IsNumeric(x.Text) Or Not IsNumeric(brutto.Text) Then Exit Select
                     mwst = CDbl(x.Text)
                     prozent = mwst / 100
                     prozentw = CDbl(1) + prozent
@@ -125,8 +125,8 @@ Public Class Form1
                 Case 3 'Ctrl+C
 
                     System.Windows.Forms.Clipboard.Clear()
-                    ' Clipboard.SetText throws when the field is empty.
-                    System.Windows.Forms.Clipboard.SetText(brutto.Text)
+                    ' An empty field leaves the clipboard empty, as SetText refuses an empty text.
+                    If brutto.Text <> "" Then System.Windows.Forms.Clipboard.SetText(brutto.Text)
 
                 Case 8 'Backspace
 
@@ -147,16 +147,17 @@ Public Class Form1
                 Case 22 'Strg+V
                     netto.Select()
                     netto.Clear()
-                    netto.SelectionStart = My.Computer.Clipboard.GetText
+                    netto.SelectionStart = Len(My.Computer.Clipboard.GetText)
                 Case 44 To 57 'Zeichen von Komma bis Ziffer 9
 
                 Case 3 'Ctrl+C
 
                     System.Windows.Forms.Clipboard.Clear()
-                    System.Windows.Forms.Clipboard.SetText(netto.Text)
+                    If netto.Text <> "" Then System.Windows.Forms.Clipboard.SetText(netto.Text)
 
                 Case 13 'Enter gedrückt
                     e.Handled = True
+                    If Not IsNumeric(netto.Text) Or Not IsNumeric(x.Text) Then Exit Select
 
                     ' The tax share is net times rate over 100, e.g. 100 at rate 19 gives 19.00,
                     ' so gross becomes 119.00.
@@ -430,17 +431,17 @@ Public Class Form1
 
    Private Sub NettoKopierenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NettoKopierenToolStripMenuItem.Click
         System.Windows.Forms.Clipboard.Clear()
-        System.Windows.Forms.Clipboard.SetText(netto.Text)
+        If netto.Text <> "" Then System.Windows.Forms.Clipboard.SetText(netto.Text)
    End Sub
 
    Private Sub MToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MToolStripMenuItem.Click
         System.Windows.Forms.Clipboard.Clear()
-        System.Windows.Forms.Clipboard.SetText(mwstanteil.Text)
+        If mwstanteil.Text <> "" Then System.Windows.Forms.Clipboard.SetText(mwstanteil.Text)
    End Sub
 
    Private Sub BruttowertKopierenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BruttowertKopierenToolStripMenuItem.Click
         System.Windows.Forms.Clipboard.Clear()
-        System.Windows.Forms.Clipboard.SetText(brutto.Text)
+        If brutto.Text <> "" Then System.Windows.Forms.Clipboard.SetText(brutto.Text)
    End Sub
 
    Private Sub AllesKopierenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AllesKopierenToolStripMenuItem.Click

@@ -90,12 +90,13 @@ Public Class frmKleines
                 Case 22                                 ' Taste Strg + V
                     brutto.Select()
                     brutto.Clear()
-                    brutto.SelectionStart = My.Computer.Clipboard.GetText
+                    brutto.SelectionStart = Len(My.Computer.Clipboard.GetText)
 
                 ' Enter has to come before the pass-through list below, because only the first
                 ' matching case runs.
                 Case Keys.Enter                         'Wenn <Enter> gedrückt wurde
                     e.Handled = True                    'Beep unterbinden
+                    If Not IsNumeric(x.Text) Or Not IsNumeric(brutto.Text) Then Exit Select
 
                     '1 draufaddieren und mit 100 teilen
                     Dim ffa As Double = 1 + CDbl(x.Text) / 100
@@ -112,7 +113,7 @@ Public Class frmKleines
                 Case 44 To 57, 8, 13 'Komma, Bindestrich, Punkt, Schrägstrich, Zahlen 0-9 sowie Backspace, ENTER
                 Case Asc(vbCtrlC)
                     Clipboard.Clear()
-                    Clipboard.SetText(brutto.Text)
+                    If brutto.Text <> "" Then Clipboard.SetText(brutto.Text)
                 ' Any character not listed above is dropped.
                 Case Else
                     e.Handled = True
@@ -128,15 +129,16 @@ Public Class frmKleines
                 Case 22
                     netto.Select()
                     netto.Clear()
-                    netto.SelectionStart = My.Computer.Clipboard.GetText
+                    netto.SelectionStart = Len(My.Computer.Clipboard.GetText)
 
                 Case 44 To 57, 8 'Komma, Bindestrich, Punkt, Schrägstrich, Zahlen 0-9 sowie Backspace
                 Case Asc(vbCtrlC)
                     Clipboard.Clear()
-                    Clipboard.SetText(netto.Text)
+                    If netto.Text <> "" Then Clipboard.SetText(netto.Text)
 
                 Case Keys.Enter
                     e.Handled = True
+                    If Not IsNumeric(netto.Text) Or Not IsNumeric(x.Text) Then Exit Select
                     ' Net times rate, e.g. net 100 at rate 7 gives VAT 7,00 and gross 107,00.
                     Dim auszurechnen As Double = CDbl(netto.Text) * CDbl(x.Text) / 100
                     mwstanteil.Text = Format(auszurechnen, "0.00")
@@ -249,17 +251,17 @@ Public Class frmKleines
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Clipboard.Clear()
-        Clipboard.SetText(netto.Text)
+        If netto.Text <> "" Then Clipboard.SetText(netto.Text)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Clipboard.Clear()
-        Clipboard.SetText(mwstanteil.Text)
+        If mwstanteil.Text <> "" Then Clipboard.SetText(mwstanteil.Text)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Clipboard.Clear()
-        Clipboard.SetText(brutto.Text)
+        If brutto.Text <> "" Then Clipboard.SetText(brutto.Text)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

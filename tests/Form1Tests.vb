@@ -9,6 +9,10 @@ Public Class Form1Tests
         Taste(f, "netto_KeyPress", ChrW(13))
         Assert.Equal("19.00", f.mwstanteil.Text)
         Assert.Equal("119.00", f.brutto.Text)
+
+        f.netto.Clear()
+        Taste(f, "netto_KeyPress", ChrW(13))
+        Assert.Equal("119.00", f.brutto.Text)
     End Sub
 
     <Fact>
@@ -19,6 +23,10 @@ Public Class Form1Tests
         Taste(f, "brutto_KeyPress", ChrW(13))
         Assert.Equal("100.00", f.netto.Text)
         Assert.Equal("19.00", f.mwstanteil.Text)
+
+        f.x.Text = ""
+        Taste(f, "brutto_KeyPress", ChrW(13))
+        Assert.Equal("100.00", f.netto.Text)
     End Sub
 
     <Fact>
@@ -63,6 +71,24 @@ Public Class Form1Tests
         Assert.Equal("119.00", Clipboard.GetText())
         f.AllesKopierenToolStripMenuItem.PerformClick()
         Assert.Equal("100 (Netto)" & vbCrLf & "19.00 (19 %)" & vbCrLf & "119.00 (Brutto)" & vbCrLf, Clipboard.GetText())
+
+        f.netto.Clear() : f.mwstanteil.Clear() : f.brutto.Clear()
+        f.NettoKopierenToolStripMenuItem.PerformClick()
+        f.MToolStripMenuItem.PerformClick()
+        f.BruttowertKopierenToolStripMenuItem.PerformClick()
+        Taste(f, "netto_KeyPress", ChrW(3))
+        Taste(f, "brutto_KeyPress", ChrW(3))
+        Assert.Equal("", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub Strg_V_leert_das_Feld_fuer_den_eingefuegten_Text()
+        Dim f = Form1Geladen()
+        f.netto.Text = "100" : f.brutto.Text = "119.00"
+        Clipboard.SetText("Summe")
+        Taste(f, "netto_KeyPress", ChrW(22))
+        Taste(f, "brutto_KeyPress", ChrW(22))
+        Assert.Equal({"", ""}, {f.netto.Text, f.brutto.Text})
     End Sub
 
     <Fact>

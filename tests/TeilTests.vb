@@ -78,6 +78,12 @@ Public Class TeilTests
         k.brutto.Text = "107"
         Taste(k, "brutto_KeyPress", ChrW(13))
         Assert.Equal({"100.00", "7.00"}, {k.netto.Text, k.mwstanteil.Text})
+
+        k.brutto.Text = "-"
+        Taste(k, "brutto_KeyPress", ChrW(13))
+        k.netto.Clear()
+        Taste(k, "netto_KeyPress", ChrW(13))
+        Assert.Equal({"7.00", "-"}, {k.mwstanteil.Text, k.brutto.Text})
     End Sub
 
     <Fact>
@@ -92,6 +98,16 @@ Public Class TeilTests
         Assert.True(k.Button1.Enabled And k.Button2.Enabled And k.Button3.Enabled)
         k.Button3.PerformClick()
         Assert.Equal("119.00", Clipboard.GetText())
+        Clipboard.SetText("Summe")
+        Taste(k, "brutto_KeyPress", ChrW(22))
+        Taste(k, "netto_KeyPress", ChrW(22))
+        Assert.Equal({"", ""}, {k.netto.Text, k.brutto.Text})
+        k.mwstanteil.Clear()
+        k.Button1.PerformClick()
+        k.Button2.PerformClick()
+        Taste(k, "netto_KeyPress", ChrW(3))
+        Taste(k, "brutto_KeyPress", ChrW(3))
+        Assert.Equal("", Clipboard.GetText())
 
         k.Button4.PerformClick()
         Assert.Equal({"", "", ""}, {k.netto.Text, k.mwstanteil.Text, k.brutto.Text})
