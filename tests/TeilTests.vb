@@ -93,7 +93,7 @@ Public Class TeilTests
         k.Show()
         Assert.False(k.Button1.Enabled)
         k.netto.Text = "100"
-        Taste(k, "Form1_KeyPress", ChrW(13))
+        Taste(k, "frmKleines_KeyPress", ChrW(13))
         Taste(k, "netto_KeyPress", ChrW(13))
         Assert.True(k.Button1.Enabled And k.Button2.Enabled And k.Button3.Enabled)
         k.Button3.PerformClick()
