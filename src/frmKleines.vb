@@ -99,9 +99,9 @@ Public Class frmKleines
                     If Not IsNumeric(x.Text) Or Not IsNumeric(brutto.Text) Then Exit Select
 
                     '1 draufaddieren und mit 100 teilen
-                    Dim ffa As Double = 1 + CDbl(x.Text) / 100
+                    Dim faktor As Double = 1 + CDbl(x.Text) / 100
                     '   netto ausrechnen 
-                    Dim nettoausgerechnet As Double = CDbl(brutto.Text) / ffa
+                    Dim nettoausgerechnet As Double = CDbl(brutto.Text) / faktor
 
                     netto.Text = Format(nettoausgerechnet, "0.00")
 
