@@ -103,7 +103,7 @@ Public Class Form1
                     If Not IsNumeric(x.Text) Or Not IsNumeric(brutto.Text) Then Exit Select
                     mwst = CDbl(x.Text)
                     prozent = mwst / 100
-                    prozentw = CDbl(1) + prozent
+                    prozentw = 1 + prozent
 
                     ' Net is gross divided by one plus the rate fraction, e.g. 119 at rate 19
                     ' gives 119 / 1.19 = 100.00.
@@ -167,7 +167,7 @@ Public Class Form1
                     mwstanteil.Text = Format(prozent, "0.00")
                     ' Gross adds the rounded tax text rather than the raw product, so the three
                     ' shown values always add up.
-                    brutto.Text = Format(CDbl(netto.Text) + CDbl(mwstanteil.Text) / 1, "0.00")
+                    brutto.Text = Format(CDbl(netto.Text) + CDbl(mwstanteil.Text), "0.00")
 
                 Case 8 'Backspace
 

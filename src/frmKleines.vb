@@ -145,7 +145,7 @@ Public Class frmKleines
 
                     ' Gross is built from the rounded VAT text so the three fields stay
                     ' consistent.
-                    brutto.Text = Format(CDbl(netto.Text) + CDbl(mwstanteil.Text) / 1, "0.00")
+                    brutto.Text = Format(CDbl(netto.Text) + CDbl(mwstanteil.Text), "0.00")
 
                 Case Else
                     e.Handled = True
