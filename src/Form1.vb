@@ -20,10 +20,8 @@ Public Class Form1
 
 
     Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click
-        Dim p As String
         ' The help file is found through StartupPath, so the working directory does not matter.
-        p = System.Windows.Forms.Application.StartupPath & "\mwst.chm"
-        System.Diagnostics.Process.Start(p)
+        System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\mwst.chm")
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
@@ -77,7 +75,6 @@ Public Class Form1
     End Sub
 
     Private Sub brutto_KeyPress(sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles brutto.KeyPress
-        Dim y, v As Double
         Dim mwst As Double
         Dim prozent As Double
         Dim prozentw As Double
@@ -107,17 +104,14 @@ Public Class Form1
 
                     ' Net is gross divided by one plus the rate fraction, e.g. 119 at rate 19
                     ' gives 119 / 1.19 = 100.00.
-                    y = CDbl(brutto.Text) / prozentw
-
                     ' Format "0.00" rounds to two places and uses the current culture's decimal
                     ' sign, and CDbl parses back with the same culture.
-                    netto.Text = Format(y, "0.00")
+                    netto.Text = Format(CDbl(brutto.Text) / prozentw, "0.00")
                     mwstanteil.Text = Format(mwstanteil.Text, "0.00")
 
-                    ' The tax share is taken from the rounded net text, not from y, so net plus
-                    ' tax always equals the shown gross, e.g. 100 at 19 gives 84.03 and 15.97.
-                    v = CDbl(brutto.Text) - CDbl(netto.Text)
-                    mwstanteil.Text = Format(v, "0.00")
+                    ' The tax share is taken from the rounded net text, so net plus tax always
+                    ' equals the shown gross, e.g. 100 at 19 gives 84.03 and 15.97.
+                    mwstanteil.Text = Format(CDbl(brutto.Text) - CDbl(netto.Text), "0.00")
 
                     'Ende Enter gedrückt
                 Case 44 To 57 'Zeichen von Komma bis Ziffer 9
@@ -139,8 +133,6 @@ Public Class Form1
     End Sub
 
     Private Sub netto_KeyPress(sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles netto.KeyPress
-        Dim mwst As Double
-        Dim prozent As Double
         With sender
             Select Case Asc(e.KeyChar)
 
@@ -161,10 +153,7 @@ Public Class Form1
 
                     ' The tax share is net times rate over 100, e.g. 100 at rate 19 gives 19.00,
                     ' so gross becomes 119.00.
-                    mwst = CDbl(netto.Text) * CDbl(x.Text)
-                    prozent = mwst / 100
-
-                    mwstanteil.Text = Format(prozent, "0.00")
+                    mwstanteil.Text = Format(CDbl(netto.Text) * CDbl(x.Text) / 100, "0.00")
                     ' Gross adds the rounded tax text rather than the raw product, so the three
                     ' shown values always add up.
                     brutto.Text = Format(CDbl(netto.Text) + CDbl(mwstanteil.Text), "0.00")
@@ -415,9 +404,7 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton5_ButtonClick(sender As Object, e As System.EventArgs) Handles ToolStripButton5.ButtonClick
-        Dim p As String
-        p = System.Windows.Forms.Application.StartupPath & "\update.exe"
-        System.Diagnostics.Process.Start(p)
+        System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\update.exe")
         ' The process ends right after the updater starts, because Process.Start does not wait for
         ' it.
         Environment.Exit(0)
