@@ -82,9 +82,8 @@ Public Class Form1
         With sender
 
 
-            ' These are character codes: 22 is Ctrl+V, 3 is Ctrl+C, 13 is Enter and 8 is
-            ' Backspace. 44 to 57 lets through comma, minus, period, slash and the digits, and
-            ' Case Else swallows every other key.
+            ' These are character codes: 22 is Ctrl+V and 8 is Backspace. 44 to 57 lets through
+            ' comma, minus, period, slash and the digits, and Case Else swallows every other key.
             Select Case (Asc(e.KeyChar))
 
                 Case 22
@@ -92,7 +91,7 @@ Public Class Form1
                     brutto.Clear()
                     brutto.SelectionStart = Len(My.Computer.Clipboard.GetText)
 
-                Case 13 '= Enter gedrückt
+                Case Keys.Enter '= Enter gedrückt
                     ' Marking Enter as handled keeps the key from reaching the text box itself.
                     e.Handled = True
 
@@ -116,7 +115,7 @@ Public Class Form1
                     'Ende Enter gedrückt
                 Case 44 To 57 'Zeichen von Komma bis Ziffer 9
 
-                Case 3 'Ctrl+C
+                Case Asc(vbCtrlC) 'Ctrl+C
 
                     System.Windows.Forms.Clipboard.Clear()
                     ' An empty field leaves the clipboard empty, as SetText refuses an empty text.
@@ -142,12 +141,12 @@ Public Class Form1
                     netto.SelectionStart = Len(My.Computer.Clipboard.GetText)
                 Case 44 To 57 'Zeichen von Komma bis Ziffer 9
 
-                Case 3 'Ctrl+C
+                Case Asc(vbCtrlC) 'Ctrl+C
 
                     System.Windows.Forms.Clipboard.Clear()
                     If netto.Text <> "" Then System.Windows.Forms.Clipboard.SetText(netto.Text)
 
-                Case 13 'Enter gedrückt
+                Case Keys.Enter 'Enter gedrückt
                     e.Handled = True
                     If Not IsNumeric(netto.Text) Or Not IsNumeric(x.Text) Then Exit Select
 
@@ -175,14 +174,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' With KeyPreview this runs before the focused field's handler. Only lower case "n" (110)
+    ''' With KeyPreview this runs before the focused field's handler. Only lower case "n"
     ''' clears the fields, and the field handlers then drop that key.
     ''' </summary>
     Private Sub Form1_KeyPress(sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         With sender
             Select Case Asc(e.KeyChar)
 
-                Case 110 'Taste "n"
+                Case Asc("n") 'Taste "n"
                     mwstanteil.Clear()
                     netto.Clear()
                     brutto.Clear()
